@@ -1,0 +1,2 @@
+Partial Class FoodNbNDDataSetFormReset
+End Class
