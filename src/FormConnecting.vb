@@ -1,0 +1,3 @@
+Public Class FormConnecting
+
+End Class

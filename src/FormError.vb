@@ -1,0 +1,3 @@
+Public Class FormError
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FormMinValue
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FormNutrientInformation
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRDAInformation
+
+End Class
