@@ -418,7 +418,6 @@ Partial Class FormFooda
         '
         Me.FoodBindingSource.DataMember = "Food"
         Me.FoodBindingSource.DataSource = Me.FoodDataSetFormFood
-        Me.FoodBindingSource.Sort = "Food"
         '
         'FoodDataSetFormFood
         '
@@ -850,6 +849,7 @@ Partial Class FormFooda
         Me.FoodBindingNavigator.PerformLayout()
         CType(Me.FoodBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FoodDataSetFormFood, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FoodBindingSource.Sort = "Food"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

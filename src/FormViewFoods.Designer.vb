@@ -93,7 +93,6 @@ Partial Class FormViewFoods
         '
         Me.FoodAmountBindingSource.DataMember = "FoodAmount"
         Me.FoodAmountBindingSource.DataSource = Me.FoodDataSetFormViewFoods
-        Me.FoodAmountBindingSource.Sort = "Food"
         '
         'FoodDataSetFormViewFoods
         '
@@ -127,6 +126,7 @@ Partial Class FormViewFoods
         CType(Me.FoodAmountDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FoodAmountBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FoodDataSetFormViewFoods, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FoodAmountBindingSource.Sort = "Food"
         CType(Me.FoodBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -43,7 +43,8 @@ Namespace System.Data.SqlServerCe
 
         Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
             MyBase.New(parameterName, value)
-            Me.Size = size
+            ' Size 0 leaves the size to the value, as SQL Server Compact does; SQLite would cut the text to 0.
+            If size <> 0 Then Me.Size = size
             Me.Direction = direction
             Me.IsNullable = isNullable
             Me.SourceColumn = sourceColumn
