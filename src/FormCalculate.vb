@@ -117,7 +117,7 @@ Public Class FormCalculate
             If ROW.Item("UseThis") = "Y" Or ROW.Item("UseThis") = "y" Then
                 R = R + 1
                 If ROW.Item("MinValue") > 0 Then NoOfMinMax = NoOfMinMax + 1
-                If ROW.Item("MaxValue") > 0 Then NoOfMinMax = NoOfMinMax + 1
+                If ROW.Item("MaxValue") >= 0 Then NoOfMinMax = NoOfMinMax + 1
             End If
         Next
         ' Worked example: 3 selected foods, 2 with a minimum and 3 with a maximum gives NoOfMinMax
