@@ -7,8 +7,8 @@ Public Class FormCalculate
         Me.NutrientAmountsTableAdapter.Fill(Me.FoodDataSetFormCalculate.NutrientAmounts)
         Me.FoodTableAdapter.Fill(Me.FoodDataSetFormCalculate.Food)
         TableAdapterFill()
-        Calculate()
-        If NoSolution = True Then Me.Close()
+        If Not NoSolution Then Calculate()
+        If NoSolution = True Then Me.Close() : Exit Sub
         ' This must run after Calculate, because Calculate writes the totals into row 0.
         If Me.FoodDataSetFormCalculate.NutrientAmounts.Rows(0).Item("Energy") > 2000 Or Me.FoodDataSetFormCalculate.NutrientAmounts.Rows(0).Item("Carbohydrate") > 230 Then MessageBox.Show("You are unlikely to lose weight with the choices you have made.", "WARNING!")
     End Sub
@@ -26,6 +26,7 @@ Public Class FormCalculate
             Else
                 MessageBox.Show(sqlExc.Message & " " & sqlExc.Number & ". You need to Turn Off your computer and then back on.")
                 MessageBox.Show(sqlExc.Message & " " & sqlExc.Number & ". Please report this error to support@nutrition.example.")
+                NoSolution = True
             End If
         End Try
     End Sub
@@ -41,6 +42,7 @@ Public Class FormCalculate
         Dim J, R As Int16
         Dim Temp2b, Value As Double
 
+        Try
         'Data.txt gets what conbines to be the object row
         For Each ROW1 As DataRow In Me.FoodDataSetFormCalculate.Food.Rows
             ' Every loop uses this same "Y"/"y" test, so the food order stays aligned across the
@@ -109,7 +111,9 @@ Public Class FormCalculate
                 Sw.WriteLine("#")
             End If
         Next
-        Sw.Close()
+        Finally
+            Sw.Close()
+        End Try
 
         R = 0 'R is no. of rows for the simplex matrix 
         NoOfMinMax = 0
@@ -129,6 +133,7 @@ Public Class FormCalculate
         Dim Matrix(0 To NoOfRows - 1, 0 To NoOfColumns - 1) As Double
 
         Sr = New StreamReader("C:\Documents and Settings\" & System.Environment.UserName & "\Application Data\Naughty but Nice Diet\Data.txt")
+        Try
         'Fill matrix
         For J = 0 To NoOfMinMax 'get object row and RDA rows
             Sr.ReadLine()
@@ -152,8 +157,10 @@ Public Class FormCalculate
             Next
             Sr.ReadLine()
         Next
-        Sr.Close()
-        File.Delete("C:\Documents and Settings\" & System.Environment.UserName & "\Application Data\Naughty but Nice Diet\Data.txt")
+        Finally
+            Sr.Close()
+            File.Delete("C:\Documents and Settings\" & System.Environment.UserName & "\Application Data\Naughty but Nice Diet\Data.txt")
+        End Try
 
         'calculate simplex pivot
         Dim MostNeg, Ratio, RatioMin, Pivot As Double
@@ -176,7 +183,11 @@ Public Class FormCalculate
             If MostNeg = 0 Then MessageBox.Show("MostNegx is 0") 'just to check
             If MostNeg = 0 Then MessageBox.Show("NIterate " & NIterate)
             For K = 0 To R - 1 'calculate ratios of the result column to the most negative column
-                Matrix(K, NoOfMinMax + R + 1) = Matrix(K, 0) / Matrix(K, MostNegx)
+                If Matrix(K, MostNegx) > 0 Then
+                    Matrix(K, NoOfMinMax + R + 1) = Matrix(K, 0) / Matrix(K, MostNegx)
+                Else
+                    Matrix(K, NoOfMinMax + R + 1) = 0
+                End If
             Next K
             RatioMin = 0.0
             ' The first positive ratio seeds RatioMin, and the next loop then looks for any
@@ -190,6 +201,11 @@ Public Class FormCalculate
                     NoSolutionCount = NoSolutionCount + 1
                 End If
             Next K
+            If RatioMin = 0 Then
+                MessageBox.Show("No diet possible. Try adding more foods.")
+                NoSolution = True
+                Exit Sub
+            End If
             For K = 0 To R - 1
                 If Matrix(K, NoOfMinMax + R + 1) > 0 And Matrix(K, NoOfMinMax + R + 1) < RatioMin Then
                     RatioMin = Matrix(K, NoOfMinMax + R + 1)
