@@ -63,19 +63,21 @@ Public Class FormFooda
             ' matches only when the message is laid out that way.
             If ex.Message.Substring(19, 7) = "UseThis" Then
                 MessageBox.Show("The length of 'Use this food' is too long. Enter y or n.", "Error")
-            End If
-
-            If ex.Message.Substring(19, 4) = "Food" Then
+            ElseIf ex.Message.Substring(19, 4) = "Food" Then
                 MessageBox.Show("The length of 'Food' is too long. The maximum is 50.", "Error")
+            Else
+                MessageBox.Show(ex.Message, "Error")
             End If
 
 
         Catch ex As SqlException
-            ' A timeout or error 15372 waits one second and then reruns the whole save, checks
-            ' included, by calling itself.
+            ' A timeout or error 15372 waits one second and then, if the user chooses to retry,
+            ' reruns the whole save, checks included, by calling itself.
             If ex.Message.Substring(0, 15) = "Timeout expired" Or ex.Number = 15372 Then
                 System.Threading.Thread.Sleep(1000)
-                FoodTableAdapterUpdate()
+                If MessageBox.Show("The database did not respond. Try saving again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then
+                    FoodTableAdapterUpdate()
+                End If
 
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to dietsupport@mail.example.", "Problem")
