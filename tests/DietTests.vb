@@ -37,14 +37,14 @@ Public Class DietTests
     Public Sub AFoodNotUsedGetsNothingAMinimumIsMetAndAMaximumOfZeroLeavesTheFoodOut()
         Sql("UPDATE Food SET UseThis = 'n', Amount = 3 WHERE Food LIKE 'Yogurt%'")
         Sql("UPDATE Food SET MinValue = 1.2 WHERE Food LIKE 'Banana%'")
-        Sql("UPDATE Food SET MaxValue = 0 WHERE Food LIKE 'Potato%'")
+        Sql("UPDATE Food SET MaxValue = 0 WHERE Food LIKE 'Chicken%'")
 
         Assert.Empty(ProduceDiet())
 
         AssertTheDietMeetsTheRda()
         Assert.Equal(0.0, Amount("Yogurt"))
         Assert.Equal(1.2, Amount("Banana"), 5)
-        Assert.Equal(0.0, Amount("Potato"))
+        Assert.Equal(0.0, Amount("Chicken"))
     End Sub
 
     <Fact>
