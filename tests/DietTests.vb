@@ -48,6 +48,14 @@ Public Class DietTests
     End Sub
 
     <Fact>
+    Public Sub ProduceDietSaysNoDietIsPossibleWhenTheChosenFoodsCannotMeetTheRda()
+        ' Without almonds the other foods, even at their maximums, give too little vitamin E.
+        Sql("UPDATE Food SET UseThis = 'n' WHERE Food LIKE 'Almonds%'")
+
+        Assert.Equal({"No diet possible. Try adding more foods."}, ProduceDiet())
+    End Sub
+
+    <Fact>
     Public Sub ProduceDietWarnsWhenTheDietHasOver230GramsOfCarbohydrate()
         Sql("UPDATE Food SET MinValue = MaxValue WHERE Food LIKE 'Bread%' OR Food LIKE 'Potato%' OR Food LIKE 'Oats%'")
 
