@@ -78,20 +78,23 @@ Public Class FormFood
 
         Catch ex As ArgumentException
             ' The column is found by its name starting at character 19 of the exception text, so
-            ' this depends on the exact message wording. Other ArgumentExceptions show no message.
+            ' this depends on the exact message wording. Other ArgumentExceptions show their message.
             If ex.Message.Substring(19, 7) = "UseThis" Then
                 MessageBox.Show("The length of 'Use this food' is too long. Enter y or n.", "Error")
-            End If
-            If ex.Message.Substring(19, 4) = "Food" Then
+            ElseIf ex.Message.Substring(19, 4) = "Food" Then
                 MessageBox.Show("The length of 'Food' is too long. The maximum is 50.", "Error")
+            Else
+                MessageBox.Show(ex.Message, "Error")
             End If
 
         Catch ex As SqlClient.SqlException
             ' A retry reruns the whole method, including Validate and the row checks, after a one
-            ' second pause.
+            ' second pause, if the user chooses to retry.
             If ex.Message.Substring(0, 15) = "Timeout expired" Or ex.Number = 15372 Then
                 Threading.Thread.Sleep(1000) 'Wait 1 second (1000 milliseconds) before trying the update again.
-                FoodTableAdapterUpdate()
+                If MessageBox.Show("The database did not respond. Try saving again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then
+                    FoodTableAdapterUpdate()
+                End If
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to support@example.com.", "Problem")
             End If

@@ -69,9 +69,11 @@ Public Class FormRDA
 
             If SQLExcept.Message.Substring(0, 15) = "Timeout expired" Or SQLExcept.Number = 15372 Then
                 Threading.Thread.Sleep(1000)
-                ' The retry reruns the whole routine, including the row delete and the negative
-                ' check.
-                RDATableAdapterUpdate()
+                ' If the user chooses to retry, the whole routine reruns, including the row delete
+                ' and the negative check.
+                If MessageBox.Show("The database did not respond. Try saving again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then
+                    RDATableAdapterUpdate()
+                End If
             Else
                 MessageBox.Show(SQLExcept.Message & " " & SQLExcept.Number & ". You need to Turn Off your computer and then back on. Please report this error to helpdesk@mail.example.", "Problem")
             End If
