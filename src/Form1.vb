@@ -88,6 +88,7 @@ Public Class Form1
         If System.IO.File.Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Naughty but Nice Diet\RDA.txt") And FoodDataSetForm1.Food.Rows.Count = 0 Then
             'Initialise Stream from Source
             Dim readerRDA As New System.IO.StreamReader("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Naughty but Nice Diet\RDA.txt")
+            Try
             Dim lineRDA As String
             'Add the data in
             Do
@@ -125,10 +126,13 @@ Public Class Form1
                 End If
             Loop
             Me.RDATableAdapter.Update(Me.FoodDataSetForm1.RDA)
-            readerRDA.Close()
+            Finally
+                readerRDA.Close()
+            End Try
 
             'Initialise Stream from Source
             Dim readerFood As New System.IO.StreamReader("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Naughty but Nice Diet\Food.txt")
+            Try
             Dim lineFood As String
             'Add the data in
             Do
@@ -170,7 +174,9 @@ Public Class Form1
                 End If
             Loop
             Me.FoodTableAdapter.Update(Me.FoodDataSetForm1.Food)
-            readerFood.Close()
+            Finally
+                readerFood.Close()
+            End Try
         End If 'Updates the program if the program has just been upgraded. Actually reads in the databases
 
         'See if the user has a Shopping List Predictor TableFood.txt data file (Shopping List Predictor Version 1.0)
@@ -194,6 +200,7 @@ Public Class Form1
             ' This first pass finds the earliest record date. It starts from the file's last write
             ' time, so the span below is never negative. Each record is 9 lines: name, date and 7
             ' more.
+            Try
             Do
                 line = reader.ReadLine()
                 If line = "EndOfFile" Then
@@ -209,7 +216,9 @@ Public Class Form1
                     reader.ReadLine()
                 Next
             Loop
-            reader.Close()
+            Finally
+                reader.Close()
+            End Try
             Dim dateExtent As TimeSpan = Datestart - dateLong
             ' A span under one day is widened to exactly one day, so the division below never uses
             ' zero or a fraction.
@@ -217,6 +226,7 @@ Public Class Form1
                 dateExtent = (Datestart.AddDays(1)) - Datestart
             End If
             Dim reader2 As System.IO.StreamReader = New System.IO.StreamReader(filename1)
+            Try
             Dim Food As String
             Dim Amount As Decimal
             Dim MinValue As Decimal
@@ -266,7 +276,9 @@ Public Class Form1
                 Next row
             Loop
             Me.FoodTableAdapter.Update(Me.FoodDataSetForm1.Food)
-            reader2.Close()
+            Finally
+                reader2.Close()
+            End Try
 
         End If 'See if the user has a Shopping List Predictor TableFood.txt data file (Shopping List Predictor Version 1.0)
 
