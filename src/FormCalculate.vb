@@ -40,7 +40,7 @@ Public Class FormCalculate
         Dim FoodID As Integer
         Dim K, NoOfRows, NoOfColumns, NoOfMinMax As Int16
         Dim J, R As Int16
-        Dim Temp2b, Value As Double
+        Dim NutrientTotal, Value As Double
 
         Try
         'Data.txt gets what conbines to be the object row
@@ -266,20 +266,20 @@ Public Class FormCalculate
         ' Each total is the sum of Food column K+1 (columns 2 to 25, as in RDA) times column 29.
         ' For example, 10×2 + 4×0.5 = 22.
         For K = 1 To 24 ' Y row for NutrientAmounts table get written to
-            Temp2b = 0
+            NutrientTotal = 0
             For Each ROW2 As DataRow In Me.FoodDataSetFormCalculate.Food.Rows 'go down the Food table
                 If ROW2.Item("UseThis") = "Y" Or ROW2.Item("UseThis") = "y" Then
-                    Temp2b = Temp2b + (ROW2.Item(K + 1) * ROW2.Item(29))
+                    NutrientTotal = NutrientTotal + (ROW2.Item(K + 1) * ROW2.Item(29))
                 End If
             Next
-            Me.FoodDataSetFormCalculate.NutrientAmounts.Rows(0).Item(K) = Temp2b
+            Me.FoodDataSetFormCalculate.NutrientAmounts.Rows(0).Item(K) = NutrientTotal
         Next
         NutrientAmountsTableAdapter.Update(Me.FoodDataSetFormCalculate.NutrientAmounts)
     End Sub
 
     Private Sub ButtonViewFoods_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonViewFoods.Click
-        Dim ObjFormOrgans As New FormViewFoods()
-        ObjFormOrgans.Show()
+        Dim ObjFormViewFoods As New FormViewFoods()
+        ObjFormViewFoods.Show()
     End Sub
     Private Sub ButtonViewNutrients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonViewNutrients.Click
         Dim ObjFormNutrientTotals As New FormNutrientTotals()
