@@ -19,7 +19,7 @@ Public Class FormCalculate
             Me.NutrientAmountsTableAdapter.Fill(Me.FoodDataSetFormCalculate.NutrientAmounts)
         Catch sqlExc As SqlException
             ' These error numbers are retried after one second. Any other error shows two messages
-            ' and returns without rethrowing.
+            ' and marks the diet as not possible, so Load closes the form without calculating.
             If sqlExc.Number = -2 Or sqlExc.Number = 15372 Or sqlExc.Number = 4064 Then
                 System.Threading.Thread.Sleep(1000) 'wait 1 sec
                 TableAdapterFill()
