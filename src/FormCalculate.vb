@@ -18,11 +18,12 @@ Public Class FormCalculate
             Me.RDATableAdapter.Fill(Me.FoodDataSetFormCalculate.RDA)
             Me.NutrientAmountsTableAdapter.Fill(Me.FoodDataSetFormCalculate.NutrientAmounts)
         Catch sqlExc As SqlException
-            ' These error numbers are retried after one second. Any other error shows two messages
-            ' and marks the diet as not possible, so Load closes the form without calculating.
+            ' These error numbers are retried after one second if the user chooses to retry. Any
+            ' other error shows two messages, and it or a cancelled retry marks the diet as not
+            ' possible, so Load closes the form without calculating.
             If sqlExc.Number = -2 Or sqlExc.Number = 15372 Or sqlExc.Number = 4064 Then
                 System.Threading.Thread.Sleep(1000) 'wait 1 sec
-                TableAdapterFill()
+                If MessageBox.Show("The database did not respond. Try loading again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then TableAdapterFill() Else NoSolution = True
             Else
                 MessageBox.Show(sqlExc.Message & " " & sqlExc.Number & ". You need to Turn Off your computer and then back on.")
                 MessageBox.Show(sqlExc.Message & " " & sqlExc.Number & ". Please report this error to support@nutrition.example.")

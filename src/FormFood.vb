@@ -17,11 +17,11 @@ Public Class FormFood
         Try
             Me.FoodTableAdapter.Fill(Me.FoodDataSetFormFood.Food)
         Catch ex As System.Data.SqlClient.SqlException
-            ' These error numbers get a one second pause and another fill attempt. Any other SQL
-            ' error is shown to the user and the table is left as it was.
+            ' These error numbers get a one second pause and, if the user chooses to retry, another
+            ' fill attempt. Any other SQL error is shown to the user and the table is left as it was.
             If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
                 Threading.Thread.Sleep(1000) 'Wait 1 second and try again.
-                TableAdapterFill()
+                If MessageBox.Show("The database did not respond. Try loading again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then TableAdapterFill()
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to support@example.com.", "Problem")
             End If
