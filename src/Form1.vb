@@ -408,9 +408,10 @@ Public Class Form1
         Writerfood.Close()
     End Sub
     ''' <summary>
-    ''' Only the three listed error numbers are retried, once per second, with no limit on attempts.
-    ''' Any other SqlException deletes both text files, which makes the next start take the
-    ''' first-run path, and then ends the program.
+    ''' Only the three listed error numbers are retried, after one second each time the user
+    ''' chooses to retry; cancelling ends the program and keeps both text files. Any other
+    ''' SqlException deletes both text files, which makes the next start take the first-run path,
+    ''' and then ends the program.
     ''' </summary>
     Private Sub TableAdapterFill()
         Try
@@ -419,7 +420,7 @@ Public Class Form1
         Catch ex As System.Data.SqlClient.SqlException
             If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
                 System.Threading.Thread.Sleep(1000)
-                TableAdapterFill()
+                If MessageBox.Show("The database did not respond. Try loading again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then TableAdapterFill() Else End
                 Exit Sub
             Else
                 If System.IO.File.Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Naughty but Nice Diet\RDA.txt") = True Then

@@ -11,10 +11,10 @@ Public Class FormRDA
         Catch SQLExcept As SqlException
             ' Repeatedly retry
             If SQLExcept.Number = -2 Or SQLExcept.Number = 15372 Or SQLExcept.Number = 4064 Then
-                ' Each retry waits one second and calls Fill again until it succeeds or another
-                ' error number arrives.
+                ' Each retry waits one second and, if the user chooses to retry, calls Fill again
+                ' until it succeeds or another error number arrives.
                 Threading.Thread.Sleep(1000)
-                Call TableAdapterFill()
+                If MessageBox.Show("The database did not respond. Try loading again?", "Problem", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then Call TableAdapterFill()
             Else
                 MessageBox.Show(SQLExcept.Message & " " & SQLExcept.Number & ". You need to Turn Off your computer and then back on. Please report this error to helpdesk@mail.example.", "Problem")
             End If
